@@ -7,8 +7,9 @@ Public Class FormMain
     End Function
 
     Private Sub dtpData_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, dtpData.ValueChanged
-        If IO.File.Exists(ArquivoDoDia()) Then
-            txtTexto.Text = IO.File.ReadAllText(ArquivoDoDia())
+        Dim arquivo As String = ArquivoDoDia()
+        If IO.File.Exists(arquivo) Then
+            txtTexto.Text = IO.File.ReadAllText(arquivo)
         Else
             txtTexto.Text = ""
         End If
