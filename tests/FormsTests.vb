@@ -63,14 +63,16 @@ Public Class FormsTests
     Public Sub Inicio_AbreLoginComFiguraEIcone()
         Dim login As Form = Nothing
         Dim figura As Image = Nothing
+        Dim icone As Icon = Nothing
         Executar(Sub()
                      login = Application.OpenForms(0)
                      figura = Achar(Of PictureBox)(login, "PictureBox1").Image
-                     Assert.NotNull(login.Icon)
+                     icone = login.Icon
                      login.Close()
                  End Sub)
         Assert.IsType(Of MeuDiario.FormLogin)(login)
         Assert.NotNull(figura)
+        Assert.NotNull(icone)
     End Sub
 
     <Fact>
